@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButtonSequenceInsertStep As System.Windows.Forms.Button
+    Friend WithEvents NumericUpDownDCWLevel As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepDCWLevel As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonDCWRampRate As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelDCWRampRateUnit As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownDCWRampRate As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButtonDCWRampTime As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelDCWRampTimeUnit As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownDCWRampTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepDCWRamp As System.Windows.Forms.Label
+    Friend WithEvents LabelStepDCWLevelUnits As System.Windows.Forms.Label
+    Friend WithEvents LabelDCWDwellTimeUnit As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownDCWDwellTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepDCWDwell As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxStepDCWMeasurements As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxStepDCWTiming As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelDCWArcUnits As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxDCWArc As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownDCWArcCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelDCWArc As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownDCWMinLeakage As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelDCWLeakage As System.Windows.Forms.Label
+    Friend WithEvents ButtonSequenceNewStep As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxDCWContinue As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownDCWMaxLeakage As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelDCWLeakageTo As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxACWMeasurements As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownACWMaxLeakage1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelACWLeakage1To As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxACWContinue As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelACWArcUnits As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxACWArc As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownACWArcCurrent As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelACWArc As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownACWMinLeakage1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelACWLeakage1 As System.Windows.Forms.Label
+    Friend WithEvents LabelStepACWLevelUnits As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownACWLevel As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepACWLevel As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxACWTiming As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownACWRampRate As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownACWRampTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelACWRampTimeUnit As System.Windows.Forms.Label
+    Friend WithEvents LabelStepACWDwell As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonACWRampTime As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelStepACWRamp As System.Windows.Forms.Label
+    Friend WithEvents LabelACWRampRateUnit As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonACWRampRate As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDownACWDwellTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepACWDwellUnits As System.Windows.Forms.Label
+    Friend WithEvents LabelStepACWFreq As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxStepDCIRMeasurements As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBoxDCIRNoMaxLeakage As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownDCIRMaxLeakage As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelDCIRLeakageTo As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxDCIRContinue As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownDCIRMinLeakage As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelDCIRLeakage As System.Windows.Forms.Label
+    Friend WithEvents LabelStepDCIRLevel As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxStepDCIRTiming As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelStepDCIRDwell As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownDCIRDwellTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepDCIRDwellUnits As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxDCIREndTest As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelStepDCIREnd As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxStepGBMeasurements As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownGBMaxLoad As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelGBLoadTo As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxGBContinue As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownGBMinLoad As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelGBLoad As System.Windows.Forms.Label
+    Friend WithEvents LabelStepGBLevelUnits As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownGBLevel As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepGBLevel As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxStepGBTiming As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelStepGBDwell As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownGBDwellTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelGBDwellUnits As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxStepLoOhmsMeasurements As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDownLoOhmsMaxLimit As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepLoOhmsLoadTo As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxLoOhmsContinue As System.Windows.Forms.CheckBox
+    Friend WithEvents NumericUpDownLoOhmsMinLimit As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepLoOhmsLoad As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxStepLoOhmsTiming As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelStepLoOhmsTestTime As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownLoOhmsTestTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepLoOhmsTestTimeUnits As System.Windows.Forms.Label
+    Friend WithEvents TabPageSequenceHold As System.Windows.Forms.TabPage
+    Friend WithEvents LabelStepPauseDelay As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownPauseDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepPauseDelayUnits As System.Windows.Forms.Label
+    Friend WithEvents LabelStepSwitchPostDelayUnits As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownSwitchPostDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepSwitchPostDelay As System.Windows.Forms.Label
+    Friend WithEvents LabelStepSwitchPreDelayUnits As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownSwitchPreDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepSwitchPreDelay As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxSysConfigSwitches As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonSysConfigPrint As System.Windows.Forms.Button
+    Friend WithEvents LabelStepHoldTimeout As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownHoldTimeout As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelStepHoldTimeoutUnits As System.Windows.Forms.Label
+    Friend WithEvents TextBoxRunStatus As System.Windows.Forms.TextBox
+    Friend WithEvents OverallProgressBarRun As System.Windows.Forms.ProgressBar
+End Class
