@@ -1,4 +1,6 @@
+Imports System.IO
 Imports System.IO.Ports
+Imports Microsoft.VisualBasic.FileIO
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
@@ -32,6 +34,9 @@ Partial Public Class Form1
         TesterModelStrings = [Enum].GetNames(GetType(Products))
         RS232PortNames = SerialPort.GetPortNames()
         ToolTip1.Active = Not CheckBoxDisableToolTips.Checked
+        ' The files that My.Settings names are loaded when they exist.
+        If File.Exists(My.Settings.UserListFileName) Then LoadUserListFile(My.Settings.UserListFileName)
+        LabelUserListStatus.Visible = False
         RegistrationTimer.Start()
         is_activated = True
     End Sub
@@ -43,6 +48,41 @@ Partial Public Class Form1
     Private Sub CheckBoxDisableToolTips_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxDisableToolTips.CheckedChanged
         ToolTip1.Active = Not CheckBoxDisableToolTips.Checked
     End Sub
+
+#End Region
+
+#Region "Files"
+    ' Every file of the program is comma-separated text: written with StreamWriter, a line per
+    ' record, and read back with TextFieldParser.
+
+    ''' <summary>
+    ''' Quotes a text field, so that a comma or a quote in it survives TextFieldParser.
+    ''' </summary>
+    Private Function Quoted(ByVal text As String) As String
+        Return """" & Replace(text & "", """", """""") & """"
+    End Function
+
+    Private Function ReadCommaFile(ByVal filename As String) As List(Of String())
+        Dim records As New List(Of String())
+        Using parser As New TextFieldParser(filename)
+            parser.SetDelimiters(",")
+            Do Until parser.EndOfData
+                records.Add(parser.ReadFields())
+            Loop
+        End Using
+        Return records
+    End Function
+
+    ''' <summary>
+    ''' Asks for a file to load or save with a dialog, starting at the given name. Returns "" when
+    ''' the user cancels.
+    ''' </summary>
+    Private Function AskFileName(ByVal dialog As FileDialog, ByVal title As String, ByVal filename As String) As String
+        dialog.Title = title
+        dialog.FileName = filename
+        If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then Return dialog.FileName
+        Return ""
+    End Function
 
 #End Region
 
