@@ -187,26 +187,26 @@ Partial Public Class Form1
             NumericUpDownDCWRampTime.Enabled = LoggedOnUser.useraccess <> AccessLevels.RunOnly
             NumericUpDownDCWRampRate.Enabled = False
         Else
-            ' This mirrors the time branch. A rate at or below Level/100000 would derive a ramp
-            ' time of 100000 or more, so the time is pinned there instead. Example: Level 5000
-            ' with RampRate 500 gives RampTime 10. A RampRate of 0.05 or less, including 0 for a
-            ' non-negative Level, sets RampTime to 100000 without dividing.
-            If DCWSteps(ShownStepNum).RampRate > (DCWSteps(ShownStepNum).Level / 100000) Then
+            ' This mirrors the time branch, with the time control's Maximum of 999.9 seconds as
+            ' the ceiling. A rate at or below Level/999.9 would derive a longer ramp time, so the
+            ' time is pinned there instead. Example: Level 5000 with RampRate 500 gives RampTime
+            ' 10. A RampRate of 0, for a non-negative Level, sets RampTime to 999.9 without dividing.
+            If DCWSteps(ShownStepNum).RampRate > (DCWSteps(ShownStepNum).Level / 999.9F) Then
                 DCWSteps(ShownStepNum).RampTime = DCWSteps(ShownStepNum).Level / DCWSteps(ShownStepNum).RampRate
             Else
-                ' 100000 is the time ceiling and matches the divisor in the threshold above.
-                ' Change both together.
-                DCWSteps(ShownStepNum).RampTime = 100000
+                ' 999.9 is the time ceiling and matches the divisor in the threshold above.
+                ' Change both together, with the time control's Maximum.
+                DCWSteps(ShownStepNum).RampTime = 999.9F
             End If
-            ' The same range rule applies here. The time control must accept 100000 and every
-            ' derived time, or this assignment throws.
+            ' The same range rule applies here. The time control accepts 999.9 and every
+            ' derived time, which the ceiling keeps at or below it.
             NumericUpDownDCWRampTime.Value = (CType(DCWSteps(ShownStepNum).RampTime, Decimal)) ' Warning!!! Narrowing Conversion.
             NumericUpDownDCWRampRate.Enabled = LoggedOnUser.useraccess <> AccessLevels.RunOnly
             NumericUpDownDCWRampTime.Enabled = False
         End If
     End Sub
     ''' <summary>
-    ''' This keeps the same rules, thresholds and 100000 limits as UpdateDCWRampTimeAndRate, applied
+    ''' This keeps the same rules, thresholds and limits as UpdateDCWRampTimeAndRate, applied
     ''' to ACWSteps and the ACW controls. Keep the two routines in step when changing either.
     ''' </summary>
     Private Sub UpdateACWRampTimeAndRate()
@@ -225,15 +225,15 @@ Partial Public Class Form1
             NumericUpDownACWRampTime.Enabled = LoggedOnUser.useraccess <> AccessLevels.RunOnly
             NumericUpDownACWRampRate.Enabled = False
         Else
-            ' Example: Level 3000 with RampRate 300 gives RampTime 10, while RampRate 0.03 or less
-            ' gives 100000.
-            If ACWSteps(ShownStepNum).RampRate > (ACWSteps(ShownStepNum).Level / 100000) Then
+            ' Example: Level 3000 with RampRate 300 gives RampTime 10, while a RampRate of
+            ' Level/999.9 or less gives 999.9, the ACW time control's Maximum.
+            If ACWSteps(ShownStepNum).RampRate > (ACWSteps(ShownStepNum).Level / 999.9F) Then
                 ACWSteps(ShownStepNum).RampTime = ACWSteps(ShownStepNum).Level / ACWSteps(ShownStepNum).RampRate
             Else
-                ACWSteps(ShownStepNum).RampTime = 100000
+                ACWSteps(ShownStepNum).RampTime = 999.9F
             End If
-            ' The ACW time control's range must cover 100000 and every derived time, or this
-            ' throws.
+            ' The ACW time control's range covers 999.9 and every derived time, which the
+            ' ceiling keeps at or below it.
             NumericUpDownACWRampTime.Value = (CType(ACWSteps(ShownStepNum).RampTime, Decimal)) ' Warning!!! Narrowing Conversion.
             NumericUpDownACWRampRate.Enabled = LoggedOnUser.useraccess <> AccessLevels.RunOnly
             NumericUpDownACWRampTime.Enabled = False

@@ -503,6 +503,7 @@ Partial Public Class Form1
                 ' Only runs for comma-free text. After a rejected edit, DUTModelString keeps the
                 ' last accepted value even though the text box shows the comma.
                 DUTModelString = TextBoxDUTModelNum.Text
+                TextBoxRunDUTModel.Text = DUTModelString
             End If
         End If
     End Sub

@@ -33,10 +33,27 @@ Partial Public Class Form1
         ReDim TestResults(maxnumteststeps)
         TesterModelStrings = [Enum].GetNames(GetType(Products))
         RS232PortNames = SerialPort.GetPortNames()
+        ComboBoxSysConfigTesterRS232Port.Items.AddRange(RS232PortNames)
+        ComboBoxSysConfigSwitchRS232Port.Items.AddRange(RS232PortNames)
+        ' A new configuration: the tester at GPIB address 1, switch unit N at address N + 1.
+        TesterGPIBAddr = 1
+        For unit As Integer = 0 To maxnumswitches - 1
+            SwitchGPIBAddr(unit) = unit + 2
+        Next
         ToolTip1.Active = Not CheckBoxDisableToolTips.Checked
         ' The files that My.Settings names are loaded when they exist.
         If File.Exists(My.Settings.UserListFileName) Then LoadUserListFile(My.Settings.UserListFileName)
         LabelUserListStatus.Visible = False
+        ShowSysConfig()
+        If File.Exists(My.Settings.SysConfigFileName) Then LoadSysConfigFile(My.Settings.SysConfigFileName)
+        LabelSysConfigChanged.Visible = False
+        ' Step 0 is no step: it keeps the designer's settings, which a new step starts with.
+        RadioButtonDCWRampTime.Checked = True
+        RadioButtonACWRampTime.Checked = True
+        KeepStep()
+        ShowSequence()
+        If File.Exists(My.Settings.TestSequenceFile) Then LoadSequenceFile(My.Settings.TestSequenceFile)
+        LabelSequenceChanged.Visible = False
         RegistrationTimer.Start()
         is_activated = True
     End Sub

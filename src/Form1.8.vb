@@ -21,7 +21,7 @@ Partial Public Class Form1
         If is_activated = True Then
             Dim rows As Control()() = UserListRows()
             For row As Integer = 0 To 11
-                Dim entry As UserItem
+                Dim entry As New UserItem
                 entry.username = Strings.Left(Trim(rows(0)(row).Text), usernamelength)
                 If entry.username <> "" Then
                     entry.password = Strings.Left(rows(1)(row).Text, usernamelength)
