@@ -54,6 +54,13 @@ Partial Public Class Form1
         ShowSequence()
         If File.Exists(My.Settings.TestSequenceFile) Then LoadSequenceFile(My.Settings.TestSequenceFile)
         LabelSequenceChanged.Visible = False
+        ResultsFormatDefaults = Array.ConvertAll(ResultsFormatBoxes(), Function(box) box.Checked)
+        If File.Exists(My.Settings.ResultsFormatFile) Then LoadResultsFormatFile(My.Settings.ResultsFormatFile)
+        LabelResultsFileFormatChanged.Visible = False
+        LabelRunPassFail.Visible = False
+        ButtonRunContinue.Enabled = False
+        LoadRegistration()
+        RegistrationTimer_Tick(sender, e)
         RegistrationTimer.Start()
         is_activated = True
     End Sub

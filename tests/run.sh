@@ -4,6 +4,12 @@
 set -u
 cd "$(dirname "$0")/.."
 dotnet build tests/JalneTix.Tests/JalneTix.Tests.vbproj -v q -nologo || exit 1
+dotnet build stubs/DeviceStandIn/DeviceStandIn.vbproj -v q -nologo || exit 1
+# The tester (a v63) and switch matrix (964) stand-in, for the tests on ports 5600 to 5663.
+mono stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe v63 964 stubs/DeviceStandIn/dut.txt 5600 >/tmp/jalnetix-standin.log 2>&1 &
+standin=$!
+trap 'kill $standin' EXIT
+export GPIB_STANDIN=127.0.0.1:5600 STANDIN_DUT=$PWD/stubs/DeviceStandIn/dut.txt
 out=tests/JalneTix.Tests/bin/Debug/net48
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
 export HOME=$(mktemp -d)
