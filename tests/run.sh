@@ -12,7 +12,9 @@ trap 'kill $standin' EXIT
 export GPIB_STANDIN=127.0.0.1:5600 STANDIN_DUT=$PWD/stubs/DeviceStandIn/dut.txt
 out=tests/JalneTix.Tests/bin/Debug/net48
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
-export HOME=$(mktemp -d)
+export HOME=$(mktemp -d) PDF_OUT=$(mktemp -d)
+# The printer stand-in: CUPS with its PDF printer as the default printer, writing to $PDF_OUT.
+bash stubs/printer.sh "$PDF_OUT" || exit 1
 xvfb-run -a mono "$runner/xunit.console.exe" "$out/JalneTix.Tests.dll" -noshadow -parallel none -xml "$HOME/results.xml"
 rc=$?
 python3 - "$HOME/results.xml" <<'PY'
