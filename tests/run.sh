@@ -4,18 +4,15 @@
 set -u
 cd "$(dirname "$0")/.."
 dotnet build tests/JalneTix.Tests/JalneTix.Tests.vbproj -v q -nologo || exit 1
-dotnet build stubs/DeviceStandIn/DeviceStandIn.vbproj -v q -nologo || exit 1
-# The tester (a v63) and switch matrix (964) stand-in, for the tests on ports 5600 to 5663.
-mono stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe v63 964 stubs/DeviceStandIn/dut.txt 5600 >/tmp/jalnetix-standin.log 2>&1 &
-standin=$!
-trap 'kill $standin' EXIT
-export GPIB_STANDIN=127.0.0.1:5600 STANDIN_DUT=$PWD/stubs/DeviceStandIn/dut.txt
+# The device stand-ins: a v63 tester and 964 switch units on ports 5600 to 5671.
+. stubs/devices.sh 5600 v63 964 || exit 1
+trap stop_devices EXIT
 out=tests/JalneTix.Tests/bin/Debug/net48
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
 export HOME=$(mktemp -d) PDF_OUT=$(mktemp -d)
 # The printer stand-in: CUPS with its PDF printer as the default printer, writing to $PDF_OUT.
 bash stubs/printer.sh "$PDF_OUT" || exit 1
-xvfb-run -a mono "$runner/xunit.console.exe" "$out/JalneTix.Tests.dll" -noshadow -parallel none -xml "$HOME/results.xml"
+xvfb-run -a env LD_PRELOAD="$JALNETIX_PRELOAD" mono "$runner/xunit.console.exe" "$out/JalneTix.Tests.dll" -noshadow -parallel none -xml "$HOME/results.xml"
 rc=$?
 python3 - "$HOME/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET

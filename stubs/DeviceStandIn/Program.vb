@@ -1,8 +1,9 @@
 ' STAND-IN for the electrical safety tester and the switch matrix units, which are devices and are
 ' not here. It is not the maker's code. It listens on the loopback address, one TCP port per device
-' slot: port baseport + 32 * board + address for a GPIB device, and the same ports for the serial
-' devices that stubs/start-devices.sh joins to them. Each slot answers, a line for a line, as a
-' tester of the given model and as a switch matrix unit of the given model (948 or 964).
+' slot: port baseport + 32 * board + address for a GPIB device on board 0 or 1, and baseport + 64 + k
+' for the serial device /dev/ttyUSB(40 + k) that stubs/devices.sh joins to it. Each slot answers, a
+' line for a line, as a tester of the given model and as a switch matrix unit of the given model
+' (948 or 964).
 ' The tester runs each step in real time (ramp, then dwell) and computes its readings from the
 ' simulated device under test in the DUT file, read again at every START.
 '
@@ -40,7 +41,7 @@ Module Program
         SwitchModel = args(1)
         DutFile = args(2)
         Dim baseport As Integer = If(args.Length > 3, CInt(args(3)), 5000)
-        For number As Integer = 0 To 63
+        For number As Integer = 0 To 71
             Dim listener As New TcpListener(IPAddress.Loopback, baseport + number)
             listener.Start()
             Dim slot As New Slot With {.Number = number}
@@ -55,7 +56,7 @@ Module Program
             accepting.IsBackground = True
             accepting.Start()
         Next
-        Console.WriteLine("Tester " & TesterModel & " and switch units " & SwitchModel & " on ports " & baseport & " to " & baseport + 63)
+        Console.WriteLine("Tester " & TesterModel & " and switch units " & SwitchModel & " on ports " & baseport & " to " & baseport + 71)
         Thread.Sleep(Timeout.Infinite)
     End Sub
 
