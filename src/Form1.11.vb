@@ -219,6 +219,7 @@ Partial Public Class Form1
         TestResults(n) = New TestResult With {.Attempted = True, .Passed = passed, .TestLevel = level, .Measurement = measurement, .Status = status}
         TextBoxRunStatus.AppendText("Step " & n & " " & StepTypeNames(StepType(n)) & ": " & status & If(StepType(n) <= TestStepType.LoOhms, "  " & level & " " & StepLevelUnits(StepType(n)) & "  " & measurement & " " & StepMeasurementUnits(StepType(n)), "") & vbCrLf)
         OverallProgressBarRun.Value = n
+        StepProgressBarRun.Value = 100
         ButtonRunContinue.Enabled = False
         If Not passed Then OverallTestStatus = StatusFail
         If status = "ABORT" Or (Not passed And Not StepContinuesOnFail(n)) Or n = MaxStepNum Then

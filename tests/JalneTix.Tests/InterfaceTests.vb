@@ -16,13 +16,7 @@ Public Class InterfaceTests
             f.TabControlMain.SelectedIndex = 2
             RunTests.MakeSequence(f)
             RunTests.Run(driver)
-            Assert.Equal("FAIL", f.LabelRunPassFail.Text)
-            Dim lines = f.TextBoxRunStatus.Lines
-            Assert.StartsWith("Step 1 DCW: PASS  100 V  0.0005 mA", lines(0))
-            Assert.StartsWith("Step 2 GB: >MAX  3 A  40 mohm", lines(1))
-            Assert.Equal("Step 3 SWITCH: PASS", lines(2))
-            Assert.Equal("Step 4 PAUSE: PASS", lines(3))
-            Assert.Equal("1" & New String("0"c, 62) & "1", RunTests.StandInSwitches(2))
+            RunTests.AssertSequenceResults(f)
             ' The tester that ran is the one on the serial port's slot.
             Using client As New TcpClient("127.0.0.1", 5600 + 64)
                 Dim writer As New StreamWriter(client.GetStream()) With {.AutoFlush = True}

@@ -35,6 +35,17 @@ Public Class RunTests
         End Using
     End Function
 
+    ''' <summary>The results of the MakeSequence run: FAIL overall, and the switch states on unit 1 (address 2).</summary>
+    Friend Shared Sub AssertSequenceResults(f As JalneTix.Form1)
+        Assert.Equal("FAIL", f.LabelRunPassFail.Text)
+        Dim lines = f.TextBoxRunStatus.Lines
+        Assert.StartsWith("Step 1 DCW: PASS  100 V  0.0005 mA", lines(0))
+        Assert.StartsWith("Step 2 GB: >MAX  3 A  40 mohm", lines(1))
+        Assert.Equal("Step 3 SWITCH: PASS", lines(2))
+        Assert.Equal("Step 4 PAUSE: PASS", lines(3))
+        Assert.Equal("1" & New String("0"c, 62) & "1", StandInSwitches(2))
+    End Sub
+
     <Fact>
     Public Sub SequenceRunsOnTheTesterAndSwitchUnits()
         Using driver As New FormDriver()
@@ -42,13 +53,7 @@ Public Class RunTests
             Configure(f, 3)
             MakeSequence(f)
             Run(driver)
-            Assert.Equal("FAIL", f.LabelRunPassFail.Text)
-            Dim lines = f.TextBoxRunStatus.Lines
-            Assert.StartsWith("Step 1 DCW: PASS  100 V  0.0005 mA", lines(0))
-            Assert.StartsWith("Step 2 GB: >MAX  3 A  40 mohm", lines(1))
-            Assert.Equal("Step 3 SWITCH: PASS", lines(2))
-            Assert.Equal("Step 4 PAUSE: PASS", lines(3))
-            Assert.Equal("1" & New String("0"c, 62) & "1", StandInSwitches(2))
+            AssertSequenceResults(f)
             Assert.Equal(4, f.OverallProgressBarRun.Value)
         End Using
     End Sub
