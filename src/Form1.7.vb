@@ -40,19 +40,16 @@ Partial Public Class Form1
         For unit As Integer = 0 To maxnumswitches - 1
             SwitchGPIBAddr(unit) = unit + 2
         Next
-        ToolTip1.Active = Not CheckBoxDisableToolTips.Checked
         ' The files that My.Settings names are loaded when they exist.
         If File.Exists(My.Settings.UserListFileName) Then LoadUserListFile(My.Settings.UserListFileName)
         LabelUserListStatus.Visible = False
-        ShowSysConfig()
-        If File.Exists(My.Settings.SysConfigFileName) Then LoadSysConfigFile(My.Settings.SysConfigFileName)
+        If File.Exists(My.Settings.SysConfigFileName) Then LoadSysConfigFile(My.Settings.SysConfigFileName) Else ShowSysConfig()
         LabelSysConfigChanged.Visible = False
         ' Step 0 is no step: it keeps the designer's settings, which a new step starts with.
         RadioButtonDCWRampTime.Checked = True
         RadioButtonACWRampTime.Checked = True
         KeepStep()
-        ShowSequence()
-        If File.Exists(My.Settings.TestSequenceFile) Then LoadSequenceFile(My.Settings.TestSequenceFile)
+        If File.Exists(My.Settings.TestSequenceFile) Then LoadSequenceFile(My.Settings.TestSequenceFile) Else ShowSequence()
         LabelSequenceChanged.Visible = False
         ResultsFormatDefaults = Array.ConvertAll(ResultsFormatBoxes(), Function(box) box.Checked)
         If File.Exists(My.Settings.ResultsFormatFile) Then LoadResultsFormatFile(My.Settings.ResultsFormatFile)

@@ -15,6 +15,9 @@ Public Class StartTests
             driver.Form.CheckBoxDisableToolTips.Checked = True
             Assert.False(driver.Form.ToolTip1.Active)
             Assert.True(JalneTix.My.MySettings.Default.DisableToolTipsChecked)
+        End Using
+        Using driver As New FormDriver()
+            Assert.False(driver.Form.ToolTip1.Active)
             driver.Form.CheckBoxDisableToolTips.Checked = False
             Assert.True(driver.Form.ToolTip1.Active)
         End Using
