@@ -27,9 +27,9 @@ Partial Public Class Form1
     ''' to the default printer.
     ''' </summary>
     Private Sub PrintReport(ByVal printtype As PrintType, ByVal documentname As String, ByVal askprinter As Boolean)
-        Dim APD As New PrintDialog
-        APD.Document = PrintDocument1
         If askprinter Then
+            Dim APD As New PrintDialog
+            APD.Document = PrintDocument1
             If APD.ShowDialog <> Windows.Forms.DialogResult.OK Then Return
         Else
             PrintDocument1.PrinterSettings = New PrinterSettings
