@@ -13,9 +13,11 @@ dotnet build "$stubs/DeviceStandIn/DeviceStandIn.vbproj" -v q -nologo >/dev/null
 mono "$stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe" "${2:-v63}" "${3:-964}" "$stubs/DeviceStandIn/dut.txt" "$base" >"${TMPDIR:-/tmp}/jalnetix-devices.log" 2>&1 &
 standin_pids=$!
 for k in 0 1 2 3 4 5 6 7; do
-    (while true; do socat PTY,link=/dev/ttyUSB$((40 + k)),rawer,echo=0,wait-slave TCP:127.0.0.1:$((base + 64 + k)) 2>/dev/null; sleep 0.1; done) &
+    # Each loop ends the socat it runs when it is ended itself.
+    (trap 'kill $socat_pid 2>/dev/null; exit' TERM
+     while true; do socat PTY,link=/dev/ttyUSB$((40 + k)),rawer,echo=0,wait-slave TCP:127.0.0.1:$((base + 64 + k)) 2>/dev/null & socat_pid=$!; wait $socat_pid; sleep 0.1; done) &
     standin_pids="$standin_pids $!"
 done
 for i in $(seq 100); do [ -e /dev/ttyUSB47 ] && break; sleep 0.1; done
 export GPIB_STANDIN=127.0.0.1:$base LD_LIBRARY_PATH="$stubs/native${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}" JALNETIX_PRELOAD="$stubs/native/ptyserial.so"
-stop_devices() { kill $standin_pids 2>/dev/null; pkill -f "socat PTY,link=/dev/ttyUSB4" 2>/dev/null; }
+stop_devices() { kill $standin_pids 2>/dev/null; }
