@@ -56,6 +56,8 @@ Partial Public Class Form1
         LabelResultsFileFormatChanged.Visible = False
         LabelRunPassFail.Visible = False
         ButtonRunContinue.Enabled = False
+        ApplyUserAccess()
+        AddHandler My.Settings.PropertyChanged, AddressOf MySettings_PropertyChanged
         LoadRegistration()
         RegistrationTimer_Tick(sender, e)
         RegistrationTimer.Start()
@@ -63,7 +65,18 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler My.Settings.PropertyChanged, AddressOf MySettings_PropertyChanged
         My.Settings.Save()
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a binding reads its setting only when its control is made, so the boxes bound to
+    ''' a file's setting read it again whenever a setting changes.
+    ''' </summary>
+    Private Sub MySettings_PropertyChanged(ByVal sender As Object, ByVal e As System.ComponentModel.PropertyChangedEventArgs)
+        For Each box As TextBox In {TextBoxUserListFile, TextBoxSysConfigFilename, TextBoxSequenceFilename, TextBoxRunTestSequenceFile, TextBoxButtonResultsFileDefName}
+            box.DataBindings("Text").ReadValue()
+        Next
     End Sub
 
     Private Sub CheckBoxDisableToolTips_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxDisableToolTips.CheckedChanged

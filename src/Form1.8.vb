@@ -134,6 +134,7 @@ Partial Public Class Form1
                 ApplyUserAccess()
             Else
                 LoggedOnUser = New UserItem
+                ApplyUserAccess()
                 LabelLoginStatus.Text = "Not Logged In"
                 TabControlMain.SelectedIndex = 0
                 MessageBox.Show("Login refused: the user name or password is not correct")
@@ -143,6 +144,7 @@ Partial Public Class Form1
 
     Private Sub ButtonLogout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLogout.Click
         LoggedOnUser = New UserItem
+        ApplyUserAccess()
         TextBoxLoginPassword.Text = ""
         LabelLoginStatus.Text = "Not Logged In"
         TabControlMain.SelectedIndex = 0
@@ -151,12 +153,14 @@ Partial Public Class Form1
     ''' <summary>
     ''' The one place where the logged on user's access level limits the pages: a FULL USER may
     ''' change everything, a NORMAL USER may edit and run sequences, a RUN ONLY USER may only load,
-    ''' view, print and run them.
+    ''' view, print and run them. Only a FULL USER sees the user list with its passwords. No user
+    ''' logged in has no rights.
     ''' </summary>
     Private Sub ApplyUserAccess()
-        Dim full As Boolean = LoggedOnUser.useraccess = AccessLevels.Full
-        Dim edit As Boolean = LoggedOnUser.useraccess <> AccessLevels.RunOnly
-        GroupBoxUserListFile.Enabled = full
+        Dim loggedin As Boolean = LoggedOnUser.username <> ""
+        Dim full As Boolean = loggedin And LoggedOnUser.useraccess = AccessLevels.Full
+        Dim edit As Boolean = loggedin And LoggedOnUser.useraccess <> AccessLevels.RunOnly
+        GroupBoxUserListFile.Visible = full
         GroupBoxSysConfigTester.Enabled = full
         GroupBoxSysConfigSwitches.Enabled = full
         ButtonSysConfigLoad.Enabled = full

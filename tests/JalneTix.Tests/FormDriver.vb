@@ -54,6 +54,18 @@ Friend Class FormDriver
         Return True
     End Function
 
+    ''' <summary>
+    ''' Saves to another file, then loads the given one: the boxes bound to the file's setting show
+    ''' each name at once.
+    ''' </summary>
+    Friend Sub AssertFileBoxesFollow(save As String, load As String, file As String, ParamArray boxes() As TextBox)
+        Dim other = IO.Path.GetTempFileName()
+        CallPrivate(save, other)
+        Assert.All(boxes, Sub(box) Assert.Equal(other, box.Text))
+        CallPrivate(load, file)
+        Assert.All(boxes, Sub(box) Assert.Equal(file, box.Text))
+    End Sub
+
     Friend Sub Dispose() Implements IDisposable.Dispose
         Answerer.Stop()
         Form.Close()

@@ -23,6 +23,8 @@ Public Class PrintTests
     Public Sub EachDocumentPrintsItsText()
         Using driver As New FormDriver()
             Dim f = driver.Form
+            UserTests.LogIn(f, "first", "")
+            f.TabControlMain.SelectedIndex = 0
             UserTests.TypeUser(f, 1, "anna", "secret", 1)
             Dim text = Printed(driver, Sub() f.ButtonUserListPrint.PerformClick())
             Assert.Contains("anna", text)

@@ -48,6 +48,7 @@ Public Class ResultsTests
             driver.Form.ButtonREsultsFormatDefault.PerformClick()
             Assert.False(driver.Form.CheckBoxResultsStepNum.Checked)
             Assert.True(driver.Form.CheckBoxResultsIncludeHDR.Checked)
+            driver.AssertFileBoxesFollow("SaveResultsFormatFile", "LoadResultsFormatFile", file, driver.Form.TextBoxButtonResultsFileDefName)
         End Using
         JalneTix.My.MySettings.Default.ResultsFormatFile = ""
     End Sub

@@ -77,6 +77,11 @@ Public Class SequenceTests
             Assert.Equal("press ""CONTINUE""", f.TextBoxHoldMessageLine2.Text)
             Assert.Equal("5", f.TextBoxHoldMessageLine5.Text)
             Assert.False(f.LabelSequenceChanged.Visible)
+            f.TabControlMain.SelectedIndex = 3
+            f.TabControlMain.SelectedIndex = 2
+            driver.AssertFileBoxesFollow("SaveSequenceFile", "LoadSequenceFile", file, f.TextBoxSequenceFilename, f.TextBoxRunTestSequenceFile)
+            f.ButtonSequenceNew.PerformClick()
+            Assert.Equal("", f.TextBoxSequenceFilename.Text & f.TextBoxRunTestSequenceFile.Text)
         End Using
         JalneTix.My.MySettings.Default.TestSequenceFile = ""
     End Sub

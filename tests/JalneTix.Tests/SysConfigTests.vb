@@ -42,6 +42,7 @@ Public Class SysConfigTests
             Assert.True(f.RadioButtonSysConfigSwitchGPIB.Checked)
             Assert.Equal(12D, f.NumericUpDownSysConfigSwitchGPIBAddr.Value)
             Assert.False(f.LabelSysConfigChanged.Visible)
+            driver.AssertFileBoxesFollow("SaveSysConfigFile", "LoadSysConfigFile", file, f.TextBoxSysConfigFilename)
         End Using
         JalneTix.My.MySettings.Default.SysConfigFileName = ""
     End Sub

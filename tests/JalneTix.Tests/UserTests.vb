@@ -20,6 +20,8 @@ Public Class UserTests
     Public Sub UserListSavedAndLoadedHoldsTheSameUsers()
         Dim file = Path.GetTempFileName()
         Using driver As New FormDriver()
+            LogIn(driver.Form, "first", "")
+            driver.Form.TabControlMain.SelectedIndex = 0
             TypeUser(driver.Form, 1, "anna", "pw,1", 0)
             TypeUser(driver.Form, 2, "bert", "pw2", 2)
             Assert.True(driver.Form.LabelUserListStatus.Visible)
@@ -32,6 +34,7 @@ Public Class UserTests
             Assert.Equal("pw,1", driver.Form.TextBoxUserListPassword1.Text)
             Assert.Equal("RUN ONLY USER", driver.Form.ComboBoxUserListLevel2.Text)
             Assert.Equal("", driver.Form.TextBoxUserListName3.Text)
+            driver.AssertFileBoxesFollow("SaveUserListFile", "LoadUserListFile", file, driver.Form.TextBoxUserListFile)
         End Using
         JalneTix.My.MySettings.Default.UserListFileName = ""
     End Sub
@@ -39,7 +42,10 @@ Public Class UserTests
     <Fact>
     Public Sub RightPasswordLogsInAtItsLevelWrongOneDoesNot()
         Using driver As New FormDriver()
+            Assert.False(driver.Form.GroupBoxUserListFile.Visible)
             TypeUser(driver.Form, 1, "anna", "secret", 1)
+            TypeUser(driver.Form, 2, "boss", "b", 0)
+            TypeUser(driver.Form, 3, "runner", "r", 2)
             LogIn(driver.Form, "anna", "wrong")
             Assert.Equal(0, driver.Form.TabControlMain.SelectedIndex)
             Assert.Equal("Not Logged In", driver.Form.LabelLoginStatus.Text)
@@ -55,6 +61,16 @@ Public Class UserTests
             driver.Form.TabControlMain.SelectedIndex = 1
             Assert.Equal(0, driver.Form.TabControlMain.SelectedIndex)
             Assert.Equal("Not Logged In", driver.Form.LabelLoginStatus.Text)
+            ' Only a FULL USER sees the user list, and only while logged in.
+            LogIn(driver.Form, "runner", "r")
+            driver.Form.TabControlMain.SelectedIndex = 0
+            Assert.False(driver.Form.GroupBoxUserListFile.Visible)
+            driver.Form.ButtonLogout.PerformClick()
+            LogIn(driver.Form, "boss", "b")
+            driver.Form.TabControlMain.SelectedIndex = 0
+            Assert.True(driver.Form.GroupBoxUserListFile.Visible)
+            driver.Form.ButtonLogout.PerformClick()
+            Assert.False(driver.Form.GroupBoxUserListFile.Visible)
         End Using
     End Sub
 
