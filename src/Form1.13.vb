@@ -51,7 +51,24 @@ Partial Public Class Form1
         Dim lines As New List(Of String)
         Dim groups As New List(Of Integer)
         ReportLines(lines, groups)
+        ' Mono prints a page unit as a point, not as the hundredth of an inch that the page's
+        ' bounds are given in, so that lines would fall off the page's edges.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
         Dim font As New Font(FontFamily.GenericMonospace, 9)
+        ' A line too wide for the page goes on over the next lines of its group, indented, broken
+        ' at a space where it has one.
+        Dim width As Integer = CInt(Int(e.MarginBounds.Width * 100 / e.Graphics.MeasureString(New String("0"c, 100), font).Width))
+        Dim k As Integer = 0
+        Do While k < lines.Count
+            If lines(k).Length > width Then
+                Dim cut As Integer = lines(k).LastIndexOf(" "c, width)
+                If cut <= 4 Then cut = width
+                lines.Insert(k + 1, "    " & lines(k).Substring(cut).TrimStart())
+                groups.Insert(k + 1, groups(k))
+                lines(k) = lines(k).Substring(0, cut).TrimEnd()
+            End If
+            k += 1
+        Loop
         Dim lineheight As Single = font.GetHeight(e.Graphics)
         Dim y As Single = e.MarginBounds.Top
         e.Graphics.DrawString(PrintDocument1.DocumentName & "    Page " & PresentPrintPage, font, Brushes.Black, e.MarginBounds.Left, y)

@@ -41,11 +41,20 @@ Public Class PrintTests
             For i = 1 To 60
                 SequenceTests.AddStep(f, 6)
             Next
+            Dim message = {"Connect the high voltage lead", "to the live terminal of the DUT", "and the return lead to its case,", "close the safety cover, then", "press CONTINUE to go on testing"}
+            SequenceTests.AddStep(f, 7)
+            f.TextBoxHoldMessageLine1.Text = message(0) : f.TextBoxHoldMessageLine2.Text = message(1) : f.TextBoxHoldMessageLine3.Text = message(2)
+            f.TextBoxHoldMessageLine4.Text = message(3) : f.TextBoxHoldMessageLine5.Text = message(4)
             text = Printed(driver, Sub() f.ButtonSequencePrint.PerformClick())
             Assert.Contains("Step 2: GB 3 A, test time 0.5 s, load 0 to 10 mohm, continue on failure", text)
             Assert.Contains("Unit 1 switches 1-64: 10000000 00000000", text)
             Assert.Contains("Page 2", text)
             Assert.Contains("Step 64: PAUSE 0 s", text)
+            ' No line falls off the page: too long, it goes on over the next lines.
+            Assert.All(Enumerable.Range(1, 65), Sub(n) Assert.Contains("Step " & n & ":", text))
+            Dim words = System.Text.RegularExpressions.Regex.Replace(text, "\s+", " ")
+            Assert.Contains("Unit 1 switches 1-64: 10000000" & String.Concat(Enumerable.Repeat(" 00000000", 6)) & " 00000001", words)
+            Assert.Contains("message: " & String.Join(" ", message), words)
         End Using
     End Sub
 
