@@ -149,7 +149,8 @@ Partial Public Class Form1
                     EndStep(True, 0, 0, "PASS")
             End Select
         Catch ex As Exception
-            EndStep(False, 0, 0, "ERROR")
+            ' A run that has ended (an auto-save or auto-print that failed) keeps its results.
+            If SequenceRunState <> SequenceRunStates.Idle Then EndStep(False, 0, 0, "ERROR")
             MessageBox.Show("The test sequence stopped: " & ex.Message)
         End Try
     End Sub

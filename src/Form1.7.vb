@@ -100,6 +100,8 @@ Partial Public Class Form1
         Dim records As New List(Of String())
         Using parser As New TextFieldParser(filename)
             parser.SetDelimiters(",")
+            ' A text field keeps its own spaces, as a password or message was typed.
+            parser.TrimWhiteSpace = False
             Do Until parser.EndOfData
                 records.Add(parser.ReadFields())
             Loop

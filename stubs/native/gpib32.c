@@ -52,17 +52,17 @@ int ibdev(int board, int pad, int sad, int tmo, int eot, int eos)
     return -1;
 }
 
-int ibwrt(int ud, const char *buffer, long count)
+int ibwrt(int ud, const char *buffer, int count)
 {
     if (ud < 1 || ud > MAXDEVICES || !sockets[ud]) return ERR;
     return send(sockets[ud], buffer, count, 0) == count ? CMPL | END : ERR;
 }
 
 /* Reads up to count bytes, to the end of a line. */
-int ibrd(int ud, char *buffer, long count)
+int ibrd(int ud, char *buffer, int count)
 {
     if (ud < 1 || ud > MAXDEVICES || !sockets[ud]) return ERR;
-    long n = 0;
+    int n = 0;
     while (n < count - 1) {
         if (recv(sockets[ud], buffer + n, 1, 0) != 1) {
             buffer[n] = 0;

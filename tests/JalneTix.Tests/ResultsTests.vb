@@ -95,6 +95,12 @@ Public Class ResultsTests
             RunTests.Run(driver)
             RunTests.Run(driver)
             Assert.Equal(2, IO.File.ReadAllLines(file).Count(Function(l) l.StartsWith("HDR,")))
+            ' A file that cannot be written leaves the run's result as it was, and says so.
+            f.TextBoxAutoSaveFileName.Text = Path.Combine(Path.GetTempPath(), "no such folder", "results.csv")
+            RunTests.Run(driver)
+            Assert.Equal("PASS", f.LabelRunPassFail.Text)
+            Assert.Equal({"Step 1 PAUSE: PASS", ""}, f.TextBoxRunStatus.Lines)
+            Assert.Single(driver.Messages)
         End Using
     End Sub
 

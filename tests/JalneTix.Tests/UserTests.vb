@@ -22,7 +22,7 @@ Public Class UserTests
         Using driver As New FormDriver()
             LogIn(driver.Form, "first", "")
             driver.Form.TabControlMain.SelectedIndex = 0
-            TypeUser(driver.Form, 1, "anna", "pw,1", 0)
+            TypeUser(driver.Form, 1, "anna", " pw,1 ", 0)
             TypeUser(driver.Form, 2, "bert", "pw2", 2)
             Assert.True(driver.Form.LabelUserListStatus.Visible)
             driver.CallPrivate("SaveUserListFile", file)
@@ -31,7 +31,7 @@ Public Class UserTests
         Using driver As New FormDriver()
             Assert.Equal(file, JalneTix.My.MySettings.Default.UserListFileName)
             Assert.Equal("anna", driver.Form.TextBoxUserListName1.Text)
-            Assert.Equal("pw,1", driver.Form.TextBoxUserListPassword1.Text)
+            Assert.Equal(" pw,1 ", driver.Form.TextBoxUserListPassword1.Text)
             Assert.Equal("RUN ONLY USER", driver.Form.ComboBoxUserListLevel2.Text)
             Assert.Equal("", driver.Form.TextBoxUserListName3.Text)
             driver.AssertFileBoxesFollow("SaveUserListFile", "LoadUserListFile", file, driver.Form.TextBoxUserListFile)
