@@ -33,6 +33,9 @@ Partial Public Class Form1
         ReDim TestResults(maxnumteststeps)
         TesterModelStrings = [Enum].GetNames(GetType(Products))
         RS232PortNames = SerialPort.GetPortNames()
+        ' The system gives the ports in no fixed order, and a configuration keeps a port by its
+        ' place in this list.
+        Array.Sort(RS232PortNames)
         ComboBoxSysConfigTesterRS232Port.Items.AddRange(RS232PortNames)
         ComboBoxSysConfigSwitchRS232Port.Items.AddRange(RS232PortNames)
         ' A new configuration: the tester at GPIB address 1, switch unit N at address N + 1.

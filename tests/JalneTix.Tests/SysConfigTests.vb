@@ -54,6 +54,9 @@ Public Class SysConfigTests
             Dim f = driver.Form
             f.RadioButtonSysConfigTesterRS232.Checked = True
             Assert.True(f.ComboBoxSysConfigTesterRS232Port.Visible)
+            ' A configuration keeps a port by its place in the list, which is in a fixed order.
+            Dim ports = f.ComboBoxSysConfigTesterRS232Port.Items.Cast(Of String)()
+            Assert.Equal(ports.OrderBy(Function(p) p), ports)
             Assert.True(f.NumericUpDownConfigTesterRS232Delay.Visible)
             Assert.False(f.NumericUpDownSysConfigTesterGPIBAddr.Visible)
             f.NumericUpDownSysConfigSwitchTotal.Value = 2
