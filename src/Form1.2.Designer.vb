@@ -87,7 +87,7 @@ Partial Class Form1
         Me.TextBoxUserListName8.MaxLength = usernamelength
         Me.TextBoxUserListName8.Name = "TextBoxUserListName8"
         Me.TextBoxUserListName8.Size = New System.Drawing.Size(233, 20)
-        Me.TextBoxUserListName8.TabIndex = userlistlength
+        Me.TextBoxUserListName8.TabIndex = 24
         Me.ToolTip1.SetToolTip(Me.TextBoxUserListName8, "User name to be used for login" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Enter a blank name to remove " & _
                 "a user")
         Me.TextBoxUserListPassword8.Location = New System.Drawing.Point(298, 253)
@@ -359,7 +359,7 @@ Partial Class Form1
         Me.LabelSysConfigTesterInterface.Text = "Interface"
         Me.LabelSysConfigTesterInterface.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.NumericUpDownSysConfigTesterGPIBAddr.Location = New System.Drawing.Point(575, 48)
-        Me.NumericUpDownSysConfigTesterGPIBAddr.Maximum = New Decimal(New Integer() {usernamelength, 0, 0, 0})
+        Me.NumericUpDownSysConfigTesterGPIBAddr.Maximum = New Decimal(New Integer() {29, 0, 0, 0})
         Me.NumericUpDownSysConfigTesterGPIBAddr.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDownSysConfigTesterGPIBAddr.Name = "NumericUpDownSysConfigTesterGPIBAddr"
         Me.NumericUpDownSysConfigTesterGPIBAddr.Size = New System.Drawing.Size(51, 20)
@@ -444,7 +444,7 @@ Partial Class Form1
         Me.ToolTip1.SetToolTip(Me.ComboBoxSysConfigSwitchModel, "Press to select the model # of the switch matrix units" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "All switch matrix" & _
                 " units must be of the same model")
         Me.NumericUpDownSysConfigSwitchTotal.Location = New System.Drawing.Point(223, 19)
-        Me.NumericUpDownSysConfigSwitchTotal.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        Me.NumericUpDownSysConfigSwitchTotal.Maximum = New Decimal(New Integer() {maxnumswitches, 0, 0, 0})
         Me.NumericUpDownSysConfigSwitchTotal.Name = "NumericUpDownSysConfigSwitchTotal"
         Me.NumericUpDownSysConfigSwitchTotal.Size = New System.Drawing.Size(51, 20)
         Me.NumericUpDownSysConfigSwitchTotal.TabIndex = 37
@@ -515,7 +515,7 @@ Partial Class Form1
         Me.NumericUpDownSysConfigSwitchGPIBBoard.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ToolTip1.SetToolTip(Me.NumericUpDownSysConfigSwitchGPIBBoard, "Defines the ID # of the GPIB Adaptor used to interface to this switch unit" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
         Me.NumericUpDownSysConfigSwitchGPIBAddr.Location = New System.Drawing.Point(547, 59)
-        Me.NumericUpDownSysConfigSwitchGPIBAddr.Maximum = New Decimal(New Integer() {usernamelength, 0, 0, 0})
+        Me.NumericUpDownSysConfigSwitchGPIBAddr.Maximum = New Decimal(New Integer() {29, 0, 0, 0})
         Me.NumericUpDownSysConfigSwitchGPIBAddr.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDownSysConfigSwitchGPIBAddr.Name = "NumericUpDownSysConfigSwitchGPIBAddr"
         Me.NumericUpDownSysConfigSwitchGPIBAddr.Size = New System.Drawing.Size(51, 20)
@@ -542,7 +542,7 @@ Partial Class Form1
         Me.ToolTip1.SetToolTip(Me.ComboBoxSysConfigSwitchRS232Baud, "Press to select the baud rate at which to communicate with this switch matrix uni" & _
                 "t")
         Me.LabelSysConfigSwitchIfaceUnit.AutoSize = True
-        Me.LabelSysConfigSwitchIfaceUnit.Location = New System.Drawing.Point(56, userlistlength)
+        Me.LabelSysConfigSwitchIfaceUnit.Location = New System.Drawing.Point(56, 24)
         Me.LabelSysConfigSwitchIfaceUnit.Name = "LabelSysConfigSwitchIfaceUnit"
         Me.LabelSysConfigSwitchIfaceUnit.Size = New System.Drawing.Size(91, 13)
         Me.LabelSysConfigSwitchIfaceUnit.TabIndex = 42

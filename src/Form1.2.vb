@@ -139,7 +139,7 @@ Partial Public Class Form1
         Me.ButtonAutoSaveFileName.Location = New System.Drawing.Point(253, 25)
         Me.ButtonAutoSaveFileName.Name = "ButtonAutoSaveFileName"
         Me.ButtonAutoSaveFileName.Size = New System.Drawing.Size(30, 23)
-        Me.ButtonAutoSaveFileName.TabIndex = userlistlength
+        Me.ButtonAutoSaveFileName.TabIndex = 24
         Me.ButtonAutoSaveFileName.Text = "..."
         Me.ToolTip1.SetToolTip(Me.ButtonAutoSaveFileName, "Press to open a dialog allowing the user to select a file for auto-saved test res" & _
                 "ults")
@@ -340,7 +340,7 @@ Partial Public Class Form1
         'LabelOverallProgress
         '
         Me.LabelOverallProgress.AutoSize = True
-        Me.LabelOverallProgress.Location = New System.Drawing.Point(34, userlistlength)
+        Me.LabelOverallProgress.Location = New System.Drawing.Point(34, 24)
         Me.LabelOverallProgress.Name = "LabelOverallProgress"
         Me.LabelOverallProgress.Size = New System.Drawing.Size(84, 13)
         Me.LabelOverallProgress.TabIndex = 19
@@ -419,7 +419,7 @@ Partial Public Class Form1
         Me.TextBoxRunTestSequenceFile.Name = "TextBoxRunTestSequenceFile"
         Me.TextBoxRunTestSequenceFile.ReadOnly = True
         Me.TextBoxRunTestSequenceFile.Size = New System.Drawing.Size(414, 20)
-        Me.TextBoxRunTestSequenceFile.TabIndex = usernamelength
+        Me.TextBoxRunTestSequenceFile.TabIndex = 29
         Me.TextBoxRunTestSequenceFile.Text = My.MySettings.Default.TestSequenceFile
         Me.ToolTip1.SetToolTip(Me.TextBoxRunTestSequenceFile, "Shows the filename (if any) associated with the present test sequence")
         '
@@ -640,7 +640,7 @@ Partial Public Class Form1
         Me.CheckBoxResultsIncludeAttempted.AutoSize = True
         Me.CheckBoxResultsIncludeAttempted.Checked = True
         Me.CheckBoxResultsIncludeAttempted.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBoxResultsIncludeAttempted.Location = New System.Drawing.Point(261, maxnumteststeps)
+        Me.CheckBoxResultsIncludeAttempted.Location = New System.Drawing.Point(261, 254)
         Me.CheckBoxResultsIncludeAttempted.Name = "CheckBoxResultsIncludeAttempted"
         Me.CheckBoxResultsIncludeAttempted.Size = New System.Drawing.Size(162, 17)
         Me.CheckBoxResultsIncludeAttempted.TabIndex = 5

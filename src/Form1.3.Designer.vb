@@ -27,7 +27,7 @@ Partial Class Form1
         '
         'ButtonSequencePrint
         '
-        Me.ButtonSequencePrint.Location = New System.Drawing.Point(userlistlength, 8)
+        Me.ButtonSequencePrint.Location = New System.Drawing.Point(24, 8)
         Me.ButtonSequencePrint.Name = "ButtonSequencePrint"
         Me.ButtonSequencePrint.Size = New System.Drawing.Size(75, 23)
         Me.ButtonSequencePrint.TabIndex = 16
@@ -38,7 +38,7 @@ Partial Class Form1
         '
         'ButtonSequenceNew
         '
-        Me.ButtonSequenceNew.Location = New System.Drawing.Point(userlistlength, 37)
+        Me.ButtonSequenceNew.Location = New System.Drawing.Point(24, 37)
         Me.ButtonSequenceNew.Name = "ButtonSequenceNew"
         Me.ButtonSequenceNew.Size = New System.Drawing.Size(75, 23)
         Me.ButtonSequenceNew.TabIndex = 0
@@ -186,7 +186,7 @@ Partial Class Form1
         Me.NumericUpDownDCWMaxLeakage.Name = "NumericUpDownDCWMaxLeakage"
         Me.NumericUpDownDCWMaxLeakage.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.NumericUpDownDCWMaxLeakage.Size = New System.Drawing.Size(69, 20)
-        Me.NumericUpDownDCWMaxLeakage.TabIndex = userlistlength
+        Me.NumericUpDownDCWMaxLeakage.TabIndex = 24
         Me.NumericUpDownDCWMaxLeakage.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ToolTip1.SetToolTip(Me.NumericUpDownDCWMaxLeakage, resources.GetString("NumericUpDownDCWMaxLeakage.ToolTip"))
         Me.NumericUpDownDCWMaxLeakage.Value = New Decimal(New Integer() {1, 0, 0, 65536})
@@ -252,7 +252,7 @@ Partial Class Form1
         Me.LabelDCWArc.AutoSize = True
         Me.LabelDCWArc.Location = New System.Drawing.Point(48, 58)
         Me.LabelDCWArc.Name = "LabelDCWArc"
-        Me.LabelDCWArc.Size = New System.Drawing.Size(usernamelength, 13)
+        Me.LabelDCWArc.Size = New System.Drawing.Size(29, 13)
         Me.LabelDCWArc.TabIndex = 11
         Me.LabelDCWArc.Text = "ARC"
         '
@@ -359,9 +359,9 @@ Partial Class Form1
         'LabelDCWRampTimeUnit
         '
         Me.LabelDCWRampTimeUnit.AutoSize = True
-        Me.LabelDCWRampTimeUnit.Location = New System.Drawing.Point(186, usernamelength)
+        Me.LabelDCWRampTimeUnit.Location = New System.Drawing.Point(186, 29)
         Me.LabelDCWRampTimeUnit.Name = "LabelDCWRampTimeUnit"
-        Me.LabelDCWRampTimeUnit.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelDCWRampTimeUnit.Size = New System.Drawing.Size(24, 13)
         Me.LabelDCWRampTimeUnit.TabIndex = 5
         Me.LabelDCWRampTimeUnit.Text = "sec"
         '
@@ -377,7 +377,7 @@ Partial Class Form1
         'RadioButtonDCWRampTime
         '
         Me.RadioButtonDCWRampTime.AutoSize = True
-        Me.RadioButtonDCWRampTime.Location = New System.Drawing.Point(69, usernamelength)
+        Me.RadioButtonDCWRampTime.Location = New System.Drawing.Point(69, 29)
         Me.RadioButtonDCWRampTime.Name = "RadioButtonDCWRampTime"
         Me.RadioButtonDCWRampTime.Size = New System.Drawing.Size(14, 13)
         Me.RadioButtonDCWRampTime.TabIndex = 6
@@ -388,7 +388,7 @@ Partial Class Form1
         'LabelStepDCWRamp
         '
         Me.LabelStepDCWRamp.AutoSize = True
-        Me.LabelStepDCWRamp.Location = New System.Drawing.Point(22, usernamelength)
+        Me.LabelStepDCWRamp.Location = New System.Drawing.Point(22, 29)
         Me.LabelStepDCWRamp.Name = "LabelStepDCWRamp"
         Me.LabelStepDCWRamp.Size = New System.Drawing.Size(35, 13)
         Me.LabelStepDCWRamp.TabIndex = 3
@@ -434,7 +434,7 @@ Partial Class Form1
         Me.LabelDCWDwellTimeUnit.AutoSize = True
         Me.LabelDCWDwellTimeUnit.Location = New System.Drawing.Point(186, 97)
         Me.LabelDCWDwellTimeUnit.Name = "LabelDCWDwellTimeUnit"
-        Me.LabelDCWDwellTimeUnit.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelDCWDwellTimeUnit.Size = New System.Drawing.Size(24, 13)
         Me.LabelDCWDwellTimeUnit.TabIndex = 12
         Me.LabelDCWDwellTimeUnit.Text = "sec"
         '
@@ -465,7 +465,7 @@ Partial Class Form1
         Me.LabelACWNotAvailable.Location = New System.Drawing.Point(150, 12)
         Me.LabelACWNotAvailable.Name = "LabelACWNotAvailable"
         Me.LabelACWNotAvailable.Size = New System.Drawing.Size(394, 16)
-        Me.LabelACWNotAvailable.TabIndex = usernamelength
+        Me.LabelACWNotAvailable.TabIndex = 29
         Me.LabelACWNotAvailable.Text = "This Test Step Type is not available for the selected tester model"
         '
         'ComboBoxACWFrequency
@@ -520,13 +520,13 @@ Partial Class Form1
         '
         Me.NumericUpDownACWMaxLeakage1.DecimalPlaces = 2
         Me.NumericUpDownACWMaxLeakage1.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.NumericUpDownACWMaxLeakage1.Location = New System.Drawing.Point(212, usernamelength)
+        Me.NumericUpDownACWMaxLeakage1.Location = New System.Drawing.Point(212, 29)
         Me.NumericUpDownACWMaxLeakage1.Maximum = New Decimal(New Integer() {405, 0, 0, 65536})
         Me.NumericUpDownACWMaxLeakage1.Minimum = New Decimal(New Integer() {1, 0, 0, 65536})
         Me.NumericUpDownACWMaxLeakage1.Name = "NumericUpDownACWMaxLeakage1"
         Me.NumericUpDownACWMaxLeakage1.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.NumericUpDownACWMaxLeakage1.Size = New System.Drawing.Size(69, 20)
-        Me.NumericUpDownACWMaxLeakage1.TabIndex = userlistlength
+        Me.NumericUpDownACWMaxLeakage1.TabIndex = 24
         Me.NumericUpDownACWMaxLeakage1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ToolTip1.SetToolTip(Me.NumericUpDownACWMaxLeakage1, resources.GetString("NumericUpDownACWMaxLeakage1.ToolTip"))
         Me.NumericUpDownACWMaxLeakage1.Value = New Decimal(New Integer() {1, 0, 0, 65536})
@@ -591,7 +591,7 @@ Partial Class Form1
         Me.LabelACWArc.AutoSize = True
         Me.LabelACWArc.Location = New System.Drawing.Point(47, 59)
         Me.LabelACWArc.Name = "LabelACWArc"
-        Me.LabelACWArc.Size = New System.Drawing.Size(usernamelength, 13)
+        Me.LabelACWArc.Size = New System.Drawing.Size(29, 13)
         Me.LabelACWArc.TabIndex = 11
         Me.LabelACWArc.Text = "ARC"
         '
@@ -599,7 +599,7 @@ Partial Class Form1
         '
         Me.NumericUpDownACWMinLeakage1.DecimalPlaces = 2
         Me.NumericUpDownACWMinLeakage1.Increment = New Decimal(New Integer() {1, 0, 0, 65536})
-        Me.NumericUpDownACWMinLeakage1.Location = New System.Drawing.Point(115, usernamelength)
+        Me.NumericUpDownACWMinLeakage1.Location = New System.Drawing.Point(115, 29)
         Me.NumericUpDownACWMinLeakage1.Maximum = New Decimal(New Integer() {405, 0, 0, 65536})
         Me.NumericUpDownACWMinLeakage1.Name = "NumericUpDownACWMinLeakage1"
         Me.NumericUpDownACWMinLeakage1.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -623,7 +623,7 @@ Partial Class Form1
         Me.LabelStepACWLevelUnits.Location = New System.Drawing.Point(211, 34)
         Me.LabelStepACWLevelUnits.Name = "LabelStepACWLevelUnits"
         Me.LabelStepACWLevelUnits.Size = New System.Drawing.Size(30, 13)
-        Me.LabelStepACWLevelUnits.TabIndex = userlistlength
+        Me.LabelStepACWLevelUnits.TabIndex = 24
         Me.LabelStepACWLevelUnits.Text = "Volts"
         '
         'NumericUpDownACWLevel
@@ -699,7 +699,7 @@ Partial Class Form1
         Me.LabelACWRampTimeUnit.AutoSize = True
         Me.LabelACWRampTimeUnit.Location = New System.Drawing.Point(186, 31)
         Me.LabelACWRampTimeUnit.Name = "LabelACWRampTimeUnit"
-        Me.LabelACWRampTimeUnit.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelACWRampTimeUnit.Size = New System.Drawing.Size(24, 13)
         Me.LabelACWRampTimeUnit.TabIndex = 5
         Me.LabelACWRampTimeUnit.Text = "sec"
         '
@@ -772,7 +772,7 @@ Partial Class Form1
         Me.LabelStepACWDwellUnits.AutoSize = True
         Me.LabelStepACWDwellUnits.Location = New System.Drawing.Point(186, 97)
         Me.LabelStepACWDwellUnits.Name = "LabelStepACWDwellUnits"
-        Me.LabelStepACWDwellUnits.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelStepACWDwellUnits.Size = New System.Drawing.Size(24, 13)
         Me.LabelStepACWDwellUnits.TabIndex = 12
         Me.LabelStepACWDwellUnits.Text = "sec"
         '

@@ -61,7 +61,7 @@ Partial Class Form1
         Me.NumericUpDownDCIRMaxLeakage.Name = "NumericUpDownDCIRMaxLeakage"
         Me.NumericUpDownDCIRMaxLeakage.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.NumericUpDownDCIRMaxLeakage.Size = New System.Drawing.Size(69, 20)
-        Me.NumericUpDownDCIRMaxLeakage.TabIndex = userlistlength
+        Me.NumericUpDownDCIRMaxLeakage.TabIndex = 24
         Me.NumericUpDownDCIRMaxLeakage.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ToolTip1.SetToolTip(Me.NumericUpDownDCIRMaxLeakage, "Defines the test limit for the maximum leakage resistance during the dwell period" & _
                 " if No Max is not checked" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If the leakage resistance is above this level then the DUT is failed with" & _
@@ -186,7 +186,7 @@ Partial Class Form1
         Me.LabelStepDCIRDwellUnits.AutoSize = True
         Me.LabelStepDCIRDwellUnits.Location = New System.Drawing.Point(186, 63)
         Me.LabelStepDCIRDwellUnits.Name = "LabelStepDCIRDwellUnits"
-        Me.LabelStepDCIRDwellUnits.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelStepDCIRDwellUnits.Size = New System.Drawing.Size(24, 13)
         Me.LabelStepDCIRDwellUnits.TabIndex = 12
         Me.LabelStepDCIRDwellUnits.Text = "sec"
         '
@@ -250,7 +250,7 @@ Partial Class Form1
         Me.NumericUpDownGBMaxLoad.Name = "NumericUpDownGBMaxLoad"
         Me.NumericUpDownGBMaxLoad.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.NumericUpDownGBMaxLoad.Size = New System.Drawing.Size(69, 20)
-        Me.NumericUpDownGBMaxLoad.TabIndex = userlistlength
+        Me.NumericUpDownGBMaxLoad.TabIndex = 24
         Me.NumericUpDownGBMaxLoad.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ToolTip1.SetToolTip(Me.NumericUpDownGBMaxLoad, "Defines the test limit for the maximum load impedance" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If the measurement is above this level th" & _
                 "en the DUT is failed with a >MAX status" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
@@ -311,7 +311,7 @@ Partial Class Form1
         'NumericUpDownGBLevel
         '
         Me.NumericUpDownGBLevel.DecimalPlaces = 2
-        Me.NumericUpDownGBLevel.Location = New System.Drawing.Point(119, usernamelength)
+        Me.NumericUpDownGBLevel.Location = New System.Drawing.Point(119, 29)
         Me.NumericUpDownGBLevel.Maximum = New Decimal(New Integer() {42, 0, 0, 0})
         Me.NumericUpDownGBLevel.Minimum = New Decimal(New Integer() {3, 0, 0, 0})
         Me.NumericUpDownGBLevel.Name = "NumericUpDownGBLevel"
@@ -372,7 +372,7 @@ Partial Class Form1
         Me.LabelGBDwellUnits.AutoSize = True
         Me.LabelGBDwellUnits.Location = New System.Drawing.Point(189, 54)
         Me.LabelGBDwellUnits.Name = "LabelGBDwellUnits"
-        Me.LabelGBDwellUnits.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelGBDwellUnits.Size = New System.Drawing.Size(24, 13)
         Me.LabelGBDwellUnits.TabIndex = 12
         Me.LabelGBDwellUnits.Text = "sec"
         '
@@ -432,7 +432,7 @@ Partial Class Form1
         Me.NumericUpDownLoOhmsMaxLimit.Name = "NumericUpDownLoOhmsMaxLimit"
         Me.NumericUpDownLoOhmsMaxLimit.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.NumericUpDownLoOhmsMaxLimit.Size = New System.Drawing.Size(69, 20)
-        Me.NumericUpDownLoOhmsMaxLimit.TabIndex = userlistlength
+        Me.NumericUpDownLoOhmsMaxLimit.TabIndex = 24
         Me.NumericUpDownLoOhmsMaxLimit.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.ToolTip1.SetToolTip(Me.NumericUpDownLoOhmsMaxLimit, "Defines the test limit for the maximum load resistance" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "If the measurement is above this level th" & _
                 "en the DUT is failed with a >MAX status" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
@@ -521,7 +521,7 @@ Partial Class Form1
         Me.LabelStepLoOhmsTestTimeUnits.AutoSize = True
         Me.LabelStepLoOhmsTestTimeUnits.Location = New System.Drawing.Point(186, 36)
         Me.LabelStepLoOhmsTestTimeUnits.Name = "LabelStepLoOhmsTestTimeUnits"
-        Me.LabelStepLoOhmsTestTimeUnits.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelStepLoOhmsTestTimeUnits.Size = New System.Drawing.Size(24, 13)
         Me.LabelStepLoOhmsTestTimeUnits.TabIndex = 12
         Me.LabelStepLoOhmsTestTimeUnits.Text = "sec"
         '
@@ -560,7 +560,7 @@ Partial Class Form1
         Me.LabelStepSwitchPostDelayUnits.AutoSize = True
         Me.LabelStepSwitchPostDelayUnits.Location = New System.Drawing.Point(524, 21)
         Me.LabelStepSwitchPostDelayUnits.Name = "LabelStepSwitchPostDelayUnits"
-        Me.LabelStepSwitchPostDelayUnits.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelStepSwitchPostDelayUnits.Size = New System.Drawing.Size(24, 13)
         Me.LabelStepSwitchPostDelayUnits.TabIndex = 5
         Me.LabelStepSwitchPostDelayUnits.Text = "sec"
         '
@@ -589,7 +589,7 @@ Partial Class Form1
         Me.LabelStepSwitchPreDelayUnits.AutoSize = True
         Me.LabelStepSwitchPreDelayUnits.Location = New System.Drawing.Point(265, 21)
         Me.LabelStepSwitchPreDelayUnits.Name = "LabelStepSwitchPreDelayUnits"
-        Me.LabelStepSwitchPreDelayUnits.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelStepSwitchPreDelayUnits.Size = New System.Drawing.Size(24, 13)
         Me.LabelStepSwitchPreDelayUnits.TabIndex = 2
         Me.LabelStepSwitchPreDelayUnits.Text = "sec"
         '

@@ -7,18 +7,7 @@ Imports Microsoft.VisualBasic
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    '###################################################################################################################################
-    'USER configuration
-    '###################################################################################################################################
-
-
-#Region "GUI Stuff##########################################################################################################"
-
-
-    '###################################################################################################################################
-    'Variables for GUI operations
-
-    '###################################################################################################################################
+#Region "GUI Stuff"
 
     Private Sub SetupSwitchStateCheckBoxes()
         'Subroutine for setting up and maintaining the Checkboxes defining the state of the 64 Switches
@@ -183,7 +172,7 @@ Partial Public Class Form1
             ' NumericUpDown.Value throws ArgumentOutOfRangeException for anything outside the
             ' control's Minimum to Maximum. That range must therefore hold 100000 and every rate
             ' this can derive. Assigning a different value also raises ValueChanged.
-            NumericUpDownDCWRampRate.Value = (CType(DCWSteps(ShownStepNum).RampRate, Decimal)) ' Warning!!! Narrowing Conversion.
+            NumericUpDownDCWRampRate.Value = CType(DCWSteps(ShownStepNum).RampRate, Decimal)
             NumericUpDownDCWRampTime.Enabled = LoggedOnUser.useraccess <> AccessLevels.RunOnly
             NumericUpDownDCWRampRate.Enabled = False
         Else
@@ -200,7 +189,7 @@ Partial Public Class Form1
             End If
             ' The same range rule applies here. The time control accepts 999.9 and every
             ' derived time, which the ceiling keeps at or below it.
-            NumericUpDownDCWRampTime.Value = (CType(DCWSteps(ShownStepNum).RampTime, Decimal)) ' Warning!!! Narrowing Conversion.
+            NumericUpDownDCWRampTime.Value = CType(DCWSteps(ShownStepNum).RampTime, Decimal)
             NumericUpDownDCWRampRate.Enabled = LoggedOnUser.useraccess <> AccessLevels.RunOnly
             NumericUpDownDCWRampTime.Enabled = False
         End If
@@ -221,7 +210,7 @@ Partial Public Class Form1
             End If
             ' The ACW rate control's Minimum to Maximum must cover 100000 and every derived rate,
             ' or this throws ArgumentOutOfRangeException.
-            NumericUpDownACWRampRate.Value = (CType(ACWSteps(ShownStepNum).RampRate, Decimal)) ' Warning!!! Narrowing Conversion.
+            NumericUpDownACWRampRate.Value = CType(ACWSteps(ShownStepNum).RampRate, Decimal)
             NumericUpDownACWRampTime.Enabled = LoggedOnUser.useraccess <> AccessLevels.RunOnly
             NumericUpDownACWRampRate.Enabled = False
         Else
@@ -234,7 +223,7 @@ Partial Public Class Form1
             End If
             ' The ACW time control's range covers 999.9 and every derived time, which the
             ' ceiling keeps at or below it.
-            NumericUpDownACWRampTime.Value = (CType(ACWSteps(ShownStepNum).RampTime, Decimal)) ' Warning!!! Narrowing Conversion.
+            NumericUpDownACWRampTime.Value = CType(ACWSteps(ShownStepNum).RampTime, Decimal)
             NumericUpDownACWRampRate.Enabled = LoggedOnUser.useraccess <> AccessLevels.RunOnly
             NumericUpDownACWRampTime.Enabled = False
         End If

@@ -755,7 +755,7 @@ Partial Class Form1
         Me.LabelStepPauseDelayUnits.AutoSize = True
         Me.LabelStepPauseDelayUnits.Location = New System.Drawing.Point(417, 40)
         Me.LabelStepPauseDelayUnits.Name = "LabelStepPauseDelayUnits"
-        Me.LabelStepPauseDelayUnits.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelStepPauseDelayUnits.Size = New System.Drawing.Size(24, 13)
         Me.LabelStepPauseDelayUnits.TabIndex = 12
         Me.LabelStepPauseDelayUnits.Text = "sec"
         '
@@ -814,7 +814,7 @@ Partial Class Form1
         Me.LabelStepHoldTimeoutUnits.AutoSize = True
         Me.LabelStepHoldTimeoutUnits.Location = New System.Drawing.Point(417, 47)
         Me.LabelStepHoldTimeoutUnits.Name = "LabelStepHoldTimeoutUnits"
-        Me.LabelStepHoldTimeoutUnits.Size = New System.Drawing.Size(userlistlength, 13)
+        Me.LabelStepHoldTimeoutUnits.Size = New System.Drawing.Size(24, 13)
         Me.LabelStepHoldTimeoutUnits.TabIndex = 12
         Me.LabelStepHoldTimeoutUnits.Text = "sec"
         '
@@ -859,7 +859,7 @@ Partial Class Form1
         Me.TextBoxHoldMessageLine1.Location = New System.Drawing.Point(138, 109)
         Me.TextBoxHoldMessageLine1.Name = "TextBoxHoldMessageLine1"
         Me.TextBoxHoldMessageLine1.Size = New System.Drawing.Size(422, 20)
-        Me.TextBoxHoldMessageLine1.TabIndex = usernamelength
+        Me.TextBoxHoldMessageLine1.TabIndex = 29
         Me.ToolTip1.SetToolTip(Me.TextBoxHoldMessageLine1, "Defines a message which is displayed on the computer while the sequence is held" & _
                 Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
         '
@@ -923,7 +923,7 @@ Partial Class Form1
         Me.LabelSequenceStepNumber.AutoSize = True
         Me.LabelSequenceStepNumber.Location = New System.Drawing.Point(179, 21)
         Me.LabelSequenceStepNumber.Name = "LabelSequenceStepNumber"
-        Me.LabelSequenceStepNumber.Size = New System.Drawing.Size(usernamelength, 13)
+        Me.LabelSequenceStepNumber.Size = New System.Drawing.Size(29, 13)
         Me.LabelSequenceStepNumber.TabIndex = 10
         Me.LabelSequenceStepNumber.Text = "Step"
         '
@@ -961,7 +961,7 @@ Partial Class Form1
         Me.CheckBoxAutoPrintDefaultPrinter.Location = New System.Drawing.Point(48, 71)
         Me.CheckBoxAutoPrintDefaultPrinter.Name = "CheckBoxAutoPrintDefaultPrinter"
         Me.CheckBoxAutoPrintDefaultPrinter.Size = New System.Drawing.Size(151, 17)
-        Me.CheckBoxAutoPrintDefaultPrinter.TabIndex = usernamelength
+        Me.CheckBoxAutoPrintDefaultPrinter.TabIndex = 29
         Me.CheckBoxAutoPrintDefaultPrinter.Text = "Auto-Print to default printer"
         Me.ToolTip1.SetToolTip(Me.CheckBoxAutoPrintDefaultPrinter, "Checked - the test report will be printed to the default windows printer" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Unch" & _
                 "ecked - the user will be presented with a dialog to request selection of the pr" & _

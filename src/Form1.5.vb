@@ -10,10 +10,6 @@ Imports System.Timers
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Sequence Option Attributes "
-#End Region
-
-
     ''' <summary>
     ''' Every CheckBoxSwitchN handler below follows the same pattern. It stores the box state at
     ''' switch index N-1 for the shown step and switch unit.
@@ -124,9 +120,7 @@ Partial Public Class Form1
     Private Sub CheckBoxSwitch25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSwitch25.CheckedChanged
         If is_activated = True Then
             If MaxStepNum <> 0 Then
-                ' userlistlength is 24, which equals 25 minus one, so this is the same slot the
-                ' numeric pattern would give.
-                SwitchEngaged(ShownStepNum, ShownSwitchStepUnit, userlistlength) = CheckBoxSwitch25.Checked
+                SwitchEngaged(ShownStepNum, ShownSwitchStepUnit, 24) = CheckBoxSwitch25.Checked
                 SetupSwitchStateCheckBoxes()
             End If
         End If
@@ -171,9 +165,7 @@ Partial Public Class Form1
     Private Sub CheckBoxSwitch30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSwitch30.CheckedChanged
         If is_activated = True Then
             If MaxStepNum <> 0 Then
-                ' usernamelength is 29, which equals 30 minus one, so this is the same slot the
-                ' numeric pattern would give.
-                SwitchEngaged(ShownStepNum, ShownSwitchStepUnit, usernamelength) = CheckBoxSwitch30.Checked
+                SwitchEngaged(ShownStepNum, ShownSwitchStepUnit, 29) = CheckBoxSwitch30.Checked
                 SetupSwitchStateCheckBoxes()
             End If
         End If

@@ -707,7 +707,7 @@ Partial Class Form1
         'LabelUserListStatus
         '
         Me.LabelUserListStatus.AutoSize = True
-        Me.LabelUserListStatus.Location = New System.Drawing.Point(178, userlistlength)
+        Me.LabelUserListStatus.Location = New System.Drawing.Point(178, 24)
         Me.LabelUserListStatus.Name = "LabelUserListStatus"
         Me.LabelUserListStatus.Size = New System.Drawing.Size(99, 13)
         Me.LabelUserListStatus.TabIndex = 99
@@ -756,7 +756,7 @@ Partial Class Form1
         Me.ComboBoxUserListLevel9.Location = New System.Drawing.Point(537, 279)
         Me.ComboBoxUserListLevel9.Name = "ComboBoxUserListLevel9"
         Me.ComboBoxUserListLevel9.Size = New System.Drawing.Size(121, 21)
-        Me.ComboBoxUserListLevel9.TabIndex = usernamelength
+        Me.ComboBoxUserListLevel9.TabIndex = 29
         Me.ToolTip1.SetToolTip(Me.ComboBoxUserListLevel9, resources.GetString("ComboBoxUserListLevel9.ToolTip"))
         '
         'ComboBoxUserListLevel8
