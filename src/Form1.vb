@@ -1,82 +1,12 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Imports System.Threading
+Imports System.Security
+Imports System.Threading.Thread
+Imports NationalInstruments
+Imports NationalInstruments.NI4882
+Imports Microsoft.Win32
+
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-
-    'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
-
-    Friend WithEvents LabelOverallProgress As System.Windows.Forms.Label
-    Friend WithEvents TextBoxRunTestSequenceFile As System.Windows.Forms.TextBox
-    Friend WithEvents LabelRunTestSequenceFile As System.Windows.Forms.Label
-    Friend WithEvents GroupBoxRunResults As System.Windows.Forms.GroupBox
-    Friend WithEvents GroupBoxRunStatus As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' A Windows Forms Timer raises Tick on the UI thread. Work in its handler blocks the form, and
-    ''' ticks do not overlap unless the handler pumps messages.
-    ''' </summary>
-    Friend WithEvents RunTimer As System.Windows.Forms.Timer
-    Friend WithEvents LabelStepActivity As System.Windows.Forms.Label
-    Friend WithEvents TextBoxRunActivity As System.Windows.Forms.TextBox
-    Friend WithEvents LabelSysConfigTesterGPIBAddr As System.Windows.Forms.Label
-    Friend WithEvents LabelSysConfigTesterGPIBBoard As System.Windows.Forms.Label
-    Friend WithEvents NumericUpDownSysConfigTesterGPIBBoard As System.Windows.Forms.NumericUpDown
-    Friend WithEvents LabelSysConfigSwitchGPIBAddr As System.Windows.Forms.Label
-    Friend WithEvents LabelSysConfigSwitchGPIBBoard As System.Windows.Forms.Label
-    Friend WithEvents NumericUpDownSysConfigSwitchGPIBBoard As System.Windows.Forms.NumericUpDown
-    Friend WithEvents ComboBoxSysConfigTesterGPIBType As System.Windows.Forms.ComboBox
-    Friend WithEvents LabelSysConfigTesterGPIBType As System.Windows.Forms.Label
-    Friend WithEvents ComboBoxSysConfigSwitchGPIBType As System.Windows.Forms.ComboBox
-    Friend WithEvents LabelSysConfigSwitchGPIBType As System.Windows.Forms.Label
-    Friend WithEvents GroupBoxUtilityRegistration As System.Windows.Forms.GroupBox
-    Friend WithEvents ButtonUtilityRegistrationKey As System.Windows.Forms.Button
-    Friend WithEvents TextBoxUtilityRegistrationKey As System.Windows.Forms.TextBox
-    Friend WithEvents LabelUtilityRegistrationKey As System.Windows.Forms.Label
-    Friend WithEvents LabelUtilityRegistrationStatus As System.Windows.Forms.Label
-    ''' <summary>
-    ''' This timer also ticks on the UI thread, so its handler competes with RunTimer and with user
-    ''' input for the same thread.
-    ''' </summary>
-    Friend WithEvents RegistrationTimer As System.Windows.Forms.Timer
-    Friend WithEvents CheckBoxSequenceGeneralNoFailARC As System.Windows.Forms.CheckBox
-    Friend WithEvents LabelSysConfigTesterRS232DelayUnits As System.Windows.Forms.Label
-    Friend WithEvents LabelSysConfigTesterRS232Delay As System.Windows.Forms.Label
-    Friend WithEvents NumericUpDownConfigTesterRS232Delay As System.Windows.Forms.NumericUpDown
-    Friend WithEvents LabelSysConfigTesterModel As System.Windows.Forms.Label
-    Friend WithEvents ComboBoxSysConfigTesterModel As System.Windows.Forms.ComboBox
-    Friend WithEvents LabelDCWLeakageUnits As System.Windows.Forms.Label
-    Friend WithEvents ComboBoxACWFrequency As System.Windows.Forms.ComboBox
-    Friend WithEvents LabelACWLeakageUnit As System.Windows.Forms.Label
-    Friend WithEvents ComboBoxDCIRLevel As System.Windows.Forms.ComboBox
-    Friend WithEvents LabelDCIRLeakageUnit As System.Windows.Forms.Label
-    Friend WithEvents LabelGBLoadUnit As System.Windows.Forms.Label
-    Friend WithEvents LabelLowOhmLoadUnit As System.Windows.Forms.Label
-    Friend WithEvents LabelDCWNotAvailable As System.Windows.Forms.Label
-    Friend WithEvents LabelACWNotAvailable As System.Windows.Forms.Label
-    Friend WithEvents LabelDCIRNotAvailable As System.Windows.Forms.Label
-    Friend WithEvents LabelGBNotAvailable As System.Windows.Forms.Label
-    Friend WithEvents LabelLowOhmsNotAvailable As System.Windows.Forms.Label
-    Friend WithEvents LabelSwitchNotAvailable As System.Windows.Forms.Label
-    Friend WithEvents CheckBoxContinuousRunFail As System.Windows.Forms.CheckBox
-    Friend WithEvents ResultFileFormatPage As System.Windows.Forms.TabPage
-    Friend WithEvents CheckBoxResultsIncludeMeasType As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsIncludeAttempted As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsIncludeHDR As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsIncludeStepType As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsStepDefinition As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsBlankFields As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsStepNum As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsIncludeNonMeas As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsUniqueHDRFields As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsPadFields As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsIncludeTestLevel As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBoxResultsOnlyAttempted As System.Windows.Forms.CheckBox
-    Friend WithEvents LabelResultsFileFormatChanged As System.Windows.Forms.Label
-    Friend WithEvents ButtonResultsFileLoad As System.Windows.Forms.Button
-    Friend WithEvents ButtonResultsFileSave As System.Windows.Forms.Button
-    Friend WithEvents LabelResultsFileFormatFile As System.Windows.Forms.Label
-    Friend WithEvents TextBoxButtonResultsFileDefName As System.Windows.Forms.TextBox
-    Friend WithEvents ButtonREsultsFormatDefault As System.Windows.Forms.Button
-    Friend WithEvents CheckBoxContinuousRun As System.Windows.Forms.CheckBox
 
 #Region "Global declarations"
     ''' <summary>
