@@ -13,9 +13,12 @@ dotnet build "$stubs/DeviceStandIn/DeviceStandIn.vbproj" -v q -nologo >/dev/null
 mono "$stubs/DeviceStandIn/bin/Debug/net48/DeviceStandIn.exe" "${2:-v63}" "${3:-964}" "$stubs/DeviceStandIn/dut.txt" "$base" >"${TMPDIR:-/tmp}/jalnetix-devices.log" 2>&1 &
 standin_pids=$!
 for k in 0 1 2 3 4 5 6 7; do
-    # Each loop ends the socat it runs when it is ended itself.
+    # Each loop ends the socat it runs when it is ended itself. It holds the terminal open itself, so
+    # that the port stays in place while the program has it closed, as a real port does.
     (trap 'kill $socat_pid 2>/dev/null; exit' TERM
-     while true; do socat PTY,link=/dev/ttyUSB$((40 + k)),rawer,echo=0,wait-slave TCP:127.0.0.1:$((base + 64 + k)) 2>/dev/null & socat_pid=$!; wait $socat_pid; sleep 0.1; done) &
+     port=/dev/ttyUSB$((40 + k))
+     while true; do socat PTY,link=$port,rawer,echo=0,wait-slave TCP:127.0.0.1:$((base + 64 + k)) 2>/dev/null & socat_pid=$!
+         until [ -e $port ]; do sleep 0.05; done; exec 3<$port; wait $socat_pid; exec 3<&-; sleep 0.1; done) &
     standin_pids="$standin_pids $!"
 done
 for i in $(seq 100); do [ -e /dev/ttyUSB47 ] && break; sleep 0.1; done

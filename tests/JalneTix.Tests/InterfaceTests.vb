@@ -23,6 +23,13 @@ Public Class InterfaceTests
                 writer.Write("RESULT?" & vbLf)
                 Assert.Equal(">MAX,3,40,0", New StreamReader(client.GetStream()).ReadLine())
             End Using
+            ' Each run closes the serial port at its end and opens it again for the next.
+            f.CheckBoxContinuousRun.Checked = True
+            f.ButtonRun.PerformClick()
+            Dim firstrun = driver.GetField("TestDate")
+            Assert.True(driver.WaitFor(Function() Not firstrun.Equals(driver.GetField("TestDate"))), "no second run")
+            f.ButtonRun.PerformClick()
+            Assert.Empty(driver.Messages)
         End Using
     End Sub
 
